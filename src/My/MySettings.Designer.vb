@@ -43,4 +43,14 @@ Namespace My
             End Get
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.Multipatch_solar_radiation.My.MySettings
+            Get
+                Return Global.Multipatch_solar_radiation.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
