@@ -19,11 +19,7 @@ Public Class ButtonTests
             Assert.True(dialog.Visible)
             Assert.Null(ArcSceneHost.Application.CurrentTool)
 
-            ArcSceneHost.Application.CurrentTool = "Navigate"
-            Dim button As New MultipatchSolarRadiation()
-            ArcSceneHost.Refresh(button)
-            ArcSceneHost.Click(button)
-            Assert.Same(dialog, Windows.Forms.Application.OpenForms.OfType(Of Form1)().Single())
+            Assert.Same(dialog, OpenDialog())
             Assert.Null(ArcSceneHost.Application.CurrentTool)
         Finally
             dialog.Close()

@@ -22,38 +22,38 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ClickingAField_LoadsItsOwnTopic_AndClickingTheFormBringsBackTheGeneralOne()
-        Dim topics As New List(Of Tuple(Of Windows.Forms.Control, String)) From {
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.cboTimeConfig, "Time configuration"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.grpBoxDay, "Time configuration"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.grpBoxMonth, "Time configuration"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.grpBoxYear, "Time configuration"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.cboInFeatureOption, "Input feature options"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.cboInFeature, "Input feature"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.cboHeight, "Height"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.cboInDEMType, "Input DEM type (raster)"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.cboInDEM, "Input DEM"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txt3DPointPath, "Output features: 3D point"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txt2DLinePath, "Output features: 2D line"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txt3DPolygonPath, "Output features: 3D polygon"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txt3DSurfacePath, "Output features: 3D Surface"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtDirectRadiationPath, "Output direct radiation features (Optional)"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtDiffuseRadiationPath, "Output diffuse radiation features (Optional)"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtDirectDurationPath, "Output direct duration features (Optional)"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtLatitude, "Latitude [Deg]"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtHeightOffset, "Height offset (optional) [m]"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtPointResolution, "Output point resolution (optional) [m]"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtSkySize, "Sky size/ Resolution (Optional) [Cells]"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtZfactor, "Z factor (Optional)"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.cboSlopeAspect, "Slope and Aspect input type (Optional)"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtDirection, "Calculation direction (Optional)"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtZenithDivision, "Zenith division (Optional)"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtAzimuthDivision, "Azimuth division (Optional)"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.cboDiffuseModel, "Diffuse model type (Optional)"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtDiffuseProportion, "Diffuse proportion (Optional)"),
-            Tuple.Create(Of Windows.Forms.Control, String)(dialog.txtTransmitivity, "Transmitivity (Optional)")}
+        Dim topics As New Dictionary(Of Windows.Forms.Control, String) From {
+            {dialog.cboTimeConfig, "Time configuration"},
+            {dialog.grpBoxDay, "Time configuration"},
+            {dialog.grpBoxMonth, "Time configuration"},
+            {dialog.grpBoxYear, "Time configuration"},
+            {dialog.cboInFeatureOption, "Input feature options"},
+            {dialog.cboInFeature, "Input feature"},
+            {dialog.cboHeight, "Height"},
+            {dialog.cboInDEMType, "Input DEM type (raster)"},
+            {dialog.cboInDEM, "Input DEM"},
+            {dialog.txt3DPointPath, "Output features: 3D point"},
+            {dialog.txt2DLinePath, "Output features: 2D line"},
+            {dialog.txt3DPolygonPath, "Output features: 3D polygon"},
+            {dialog.txt3DSurfacePath, "Output features: 3D Surface"},
+            {dialog.txtDirectRadiationPath, "Output direct radiation features (Optional)"},
+            {dialog.txtDiffuseRadiationPath, "Output diffuse radiation features (Optional)"},
+            {dialog.txtDirectDurationPath, "Output direct duration features (Optional)"},
+            {dialog.txtLatitude, "Latitude [Deg]"},
+            {dialog.txtHeightOffset, "Height offset (optional) [m]"},
+            {dialog.txtPointResolution, "Output point resolution (optional) [m]"},
+            {dialog.txtSkySize, "Sky size/ Resolution (Optional) [Cells]"},
+            {dialog.txtZfactor, "Z factor (Optional)"},
+            {dialog.cboSlopeAspect, "Slope and Aspect input type (Optional)"},
+            {dialog.txtDirection, "Calculation direction (Optional)"},
+            {dialog.txtZenithDivision, "Zenith division (Optional)"},
+            {dialog.txtAzimuthDivision, "Azimuth division (Optional)"},
+            {dialog.cboDiffuseModel, "Diffuse model type (Optional)"},
+            {dialog.txtDiffuseProportion, "Diffuse proportion (Optional)"},
+            {dialog.txtTransmitivity, "Transmitivity (Optional)"}}
         For Each topic In topics
-            UserClick(topic.Item1)
-            Assert.Equal(topic.Item2, HelpTitle())
+            UserClick(topic.Key)
+            Assert.Equal(topic.Value, HelpTitle())
         Next
 
         UserClick(dialog)
