@@ -83,6 +83,7 @@ Public Class Form1Tests
     Public Sub ShowHelp_WidensTheForm_AndHideHelpNarrowsIt()
         dialog.btnHelp.PerformClick()
         Assert.Equal(562, dialog.Width)
+        Assert.InRange(dialog.RTBHelpBox.Right, 0, dialog.ClientSize.Width)
         Assert.Equal("<<Hide help", dialog.btnHelp.Text)
 
         dialog.btnHelp.PerformClick()
@@ -101,6 +102,7 @@ Public Class Form1Tests
         UserClick(dialog.lblOptionalSettings)
         Assert.Equal(515, dialog.Height)
         Assert.Equal(New Point(3, 456), dialog.Panel1.Location)
+        Assert.False(dialog.lblOptionalSettings.Bounds.IntersectsWith(dialog.Panel1.Bounds))
         Assert.Equal("Other optional settings >>", dialog.lblOptionalSettings.Text)
         Assert.Equal(475, dialog.RTBHelpBox.Height)
     End Sub
