@@ -2,10 +2,13 @@ Public Class Form1
 
     'The main form
 
+    ' The help topics are copied beside the add-in's assembly, so they are found from any working folder.
+    Private ReadOnly HelpFolder As String = IO.Path.GetDirectoryName(New Uri(GetType(Form1).Assembly.CodeBase).LocalPath) & "\Help"
+
     Private Sub Form1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click
 
         ' Clicking an empty part of the form brings back the general tool help.
-        RTBHelpBox.LoadFile("..\..\Help\ToolHelp.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\ToolHelp.rtf")
 
     End Sub
 
@@ -15,70 +18,67 @@ Public Class Form1
         ' Setting this text selects the matching item, which raises SelectedIndexChanged and
         ' leaves only the day box showing. Without this line the year box would show first.
         cboTimeConfig.Text = "Within a day"
-        ' The help path is relative to the current working directory, not to the executable, so it
-        ' only resolves when the process starts two levels below the folder that holds Help.
-        ' RichTextBox.LoadFile throws if the file is absent.
-        RTBHelpBox.LoadFile("..\..\Help\ToolHelp.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\ToolHelp.rtf")
 
     End Sub
 
     Private Sub cboTimeConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTimeConfig.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\TimeConfiguration.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\TimeConfiguration.rtf")
 
     End Sub
 
     Private Sub cboInFeatureOption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInFeatureOption.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\InputFeatureOption.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\InputFeatureOption.rtf")
 
     End Sub
 
     Private Sub cboInFeature_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInFeature.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\InputFeature.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\InputFeature.rtf")
 
     End Sub
 
     Private Sub cboHeight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboHeight.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\Height.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\Height.rtf")
 
     End Sub
 
     Private Sub cboInDEMType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInDEMType.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\InputDEMType.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\InputDEMType.rtf")
 
     End Sub
 
     Private Sub cboInDEM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboInDEM.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\InputDEM.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\InputDEM.rtf")
 
     End Sub
 
     Private Sub txt3DPointPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt3DPointPath.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\Output3DPoint.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\Output3DPoint.rtf")
 
     End Sub
 
     Private Sub txt2DLinePath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt2DLinePath.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\Output2DLine.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\Output2DLine.rtf")
 
     End Sub
 
     Private Sub txt3DPolygonPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt3DPolygonPath.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\Output3DPolygon.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\Output3DPolygon.rtf")
 
     End Sub
 
     Private Sub txt3DSurfacePath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt3DSurfacePath.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\Output3DSurface.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\Output3DSurface.rtf")
 
     End Sub
 
@@ -86,19 +86,19 @@ Public Class Form1
 
         ' The help file names in these handlers must match the files on disk exactly as spelled
         ' here.
-        RTBHelpBox.LoadFile("..\..\Help\OptioanalOutputDirectRadiation.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\OptioanalOutputDirectRadiation.rtf")
 
     End Sub
 
     Private Sub txtDiffuseRadiationPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiffuseRadiationPath.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\OptioanalOutputDiffuseRadiation.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\OptioanalOutputDiffuseRadiation.rtf")
 
     End Sub
 
     Private Sub txtDirectDurationPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDirectDurationPath.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\OptioanalOutputDirectDuration.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\OptioanalOutputDirectDuration.rtf")
 
     End Sub
 
@@ -107,91 +107,91 @@ Public Class Form1
     ''' </summary>
     Private Sub grpBoxDay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grpBoxDay.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\TimeConfiguration.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\TimeConfiguration.rtf")
 
     End Sub
 
     Private Sub grpBoxMonth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grpBoxMonth.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\TimeConfiguration.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\TimeConfiguration.rtf")
 
     End Sub
 
     Private Sub grpBoxYear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grpBoxYear.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\TimeConfiguration.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\TimeConfiguration.rtf")
 
     End Sub
 
     Private Sub txtLatitude_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLatitude.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\Latitude.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\Latitude.rtf")
 
     End Sub
 
     Private Sub txtHeightOffset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtHeightOffset.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\HeightOffset.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\HeightOffset.rtf")
 
     End Sub
 
     Private Sub txtPointResolution_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPointResolution.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\OutputPointResolution.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\OutputPointResolution.rtf")
 
     End Sub
 
     Private Sub txtSkySize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSkySize.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\SkySize.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\SkySize.rtf")
 
     End Sub
 
     Private Sub txtZfactor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtZfactor.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\ZFactor.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\ZFactor.rtf")
 
     End Sub
 
     Private Sub cboSlopeAspect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSlopeAspect.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\SlopeAndAspectInput.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\SlopeAndAspectInput.rtf")
 
     End Sub
 
     Private Sub txtDirection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDirection.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\CalculationDirection.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\CalculationDirection.rtf")
 
     End Sub
 
     Private Sub txtZenithDivision_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtZenithDivision.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\ZenithDivision.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\ZenithDivision.rtf")
 
     End Sub
 
     Private Sub txtAzimuthDivision_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAzimuthDivision.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\AzimuthDivision.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\AzimuthDivision.rtf")
 
     End Sub
 
     Private Sub cboDiffuseModel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDiffuseModel.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\DiffuseModelType.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\DiffuseModelType.rtf")
 
     End Sub
 
     Private Sub txtDiffuseProportion_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiffuseProportion.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\DiffusePrpportion.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\DiffusePrpportion.rtf")
 
     End Sub
 
     Private Sub txtTransmitivity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTransmitivity.Click
 
-        RTBHelpBox.LoadFile("..\..\Help\Transmitivity.rtf")
+        RTBHelpBox.LoadFile(HelpFolder & "\Transmitivity.rtf")
 
     End Sub
 

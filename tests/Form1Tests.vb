@@ -2,7 +2,7 @@
 Public Class Form1Tests
     Implements IDisposable
 
-    Private ReadOnly dialog As Form1 = OpenDialog()
+    Private dialog As Form1 = OpenDialog()
 
     Public Sub Dispose() Implements IDisposable.Dispose
         dialog.Close()
@@ -17,6 +17,14 @@ Public Class Form1Tests
         Assert.True(dialog.grpBoxDay.Visible)
         Assert.False(dialog.grpBoxMonth.Visible)
         Assert.False(dialog.grpBoxYear.Visible)
+        Assert.Equal("Vertical solar radiation", HelpTitle())
+
+        ' The help is found beside the add-in, whatever folder the host runs in.
+        dialog.Close()
+        Dim folder As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        dialog = OpenDialog()
+        Environment.CurrentDirectory = folder
         Assert.Equal("Vertical solar radiation", HelpTitle())
     End Sub
 
