@@ -254,14 +254,14 @@ Public Class Form1
         ' the taller form.
         If lblOptionalSettings.Text = "Other optional settings >>" Then
             Me.Height = 678
-            Panel1.Location = New Point((3), (621))
+            Panel1.Location = New Point(3, 621)
             lblOptionalSettings.Text = "<< Other optional settings"
             RTBHelpBox.Height = 640
         Else
             Me.Height = 515
             ' When collapsed, the panel returns to 456 and covers the settings tabs at 458,
             ' because it was added to the form first and so draws on top.
-            Panel1.Location = New Point((3), (456))
+            Panel1.Location = New Point(3, 456)
             lblOptionalSettings.Text = "Other optional settings >>"
             RTBHelpBox.Height = 475
         End If
