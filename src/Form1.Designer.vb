@@ -69,11 +69,11 @@ Partial Class Form1
         Me.txt2DLinePath = New System.Windows.Forms.TextBox()
         Me.txt3DPointPath = New System.Windows.Forms.TextBox()
         Me.btnSave3DSurface = New System.Windows.Forms.Button()
-        Me.btnSave2DPolygon = New System.Windows.Forms.Button()
+        Me.btnSave3DPolygon = New System.Windows.Forms.Button()
         Me.btnSave2DLine = New System.Windows.Forms.Button()
         Me.btnSave3Dpoint = New System.Windows.Forms.Button()
         Me.cb3DSurface = New System.Windows.Forms.CheckBox()
-        Me.cb2DPolygon = New System.Windows.Forms.CheckBox()
+        Me.cb3DPolygon = New System.Windows.Forms.CheckBox()
         Me.cb2DLine = New System.Windows.Forms.CheckBox()
         Me.cb3DPoint = New System.Windows.Forms.CheckBox()
         Me.Label37 = New System.Windows.Forms.Label()
@@ -599,18 +599,18 @@ Partial Class Form1
         Me.btnSave3DSurface.TabIndex = 53
         Me.btnSave3DSurface.UseVisualStyleBackColor = True
         '
-        'btnSave2DPolygon
+        'btnSave3DPolygon
         '
-        Me.btnSave2DPolygon.BackgroundImage = CType(resources.GetObject("btnSave2DPolygon.BackgroundImage"), System.Drawing.Image)
-        Me.btnSave2DPolygon.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.btnSave2DPolygon.Cursor = System.Windows.Forms.Cursors.Default
-        Me.btnSave2DPolygon.Enabled = False
-        Me.btnSave2DPolygon.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.btnSave2DPolygon.Location = New System.Drawing.Point(303, 63)
-        Me.btnSave2DPolygon.Name = "btnSave2DPolygon"
-        Me.btnSave2DPolygon.Size = New System.Drawing.Size(20, 20)
-        Me.btnSave2DPolygon.TabIndex = 51
-        Me.btnSave2DPolygon.UseVisualStyleBackColor = True
+        Me.btnSave3DPolygon.BackgroundImage = CType(resources.GetObject("btnSave3DPolygon.BackgroundImage"), System.Drawing.Image)
+        Me.btnSave3DPolygon.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.btnSave3DPolygon.Cursor = System.Windows.Forms.Cursors.Default
+        Me.btnSave3DPolygon.Enabled = False
+        Me.btnSave3DPolygon.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.btnSave3DPolygon.Location = New System.Drawing.Point(303, 63)
+        Me.btnSave3DPolygon.Name = "btnSave3DPolygon"
+        Me.btnSave3DPolygon.Size = New System.Drawing.Size(20, 20)
+        Me.btnSave3DPolygon.TabIndex = 51
+        Me.btnSave3DPolygon.UseVisualStyleBackColor = True
         '
         'btnSave2DLine
         '
@@ -647,14 +647,14 @@ Partial Class Form1
         Me.cb3DSurface.TabIndex = 48
         Me.cb3DSurface.UseVisualStyleBackColor = True
         '
-        'cb2DPolygon
+        'cb3DPolygon
         '
-        Me.cb2DPolygon.AutoSize = True
-        Me.cb2DPolygon.Location = New System.Drawing.Point(8, 66)
-        Me.cb2DPolygon.Name = "cb2DPolygon"
-        Me.cb2DPolygon.Size = New System.Drawing.Size(15, 14)
-        Me.cb2DPolygon.TabIndex = 47
-        Me.cb2DPolygon.UseVisualStyleBackColor = True
+        Me.cb3DPolygon.AutoSize = True
+        Me.cb3DPolygon.Location = New System.Drawing.Point(8, 66)
+        Me.cb3DPolygon.Name = "cb3DPolygon"
+        Me.cb3DPolygon.Size = New System.Drawing.Size(15, 14)
+        Me.cb3DPolygon.TabIndex = 47
+        Me.cb3DPolygon.UseVisualStyleBackColor = True
         '
         'cb2DLine
         '
@@ -852,12 +852,12 @@ Partial Class Form1
         Me.tabPageOutput.Controls.Add(Me.txt3DPolygonPath)
         Me.tabPageOutput.Controls.Add(Me.cb2DLine)
         Me.tabPageOutput.Controls.Add(Me.txt2DLinePath)
-        Me.tabPageOutput.Controls.Add(Me.cb2DPolygon)
+        Me.tabPageOutput.Controls.Add(Me.cb3DPolygon)
         Me.tabPageOutput.Controls.Add(Me.txt3DPointPath)
         Me.tabPageOutput.Controls.Add(Me.cb3DSurface)
         Me.tabPageOutput.Controls.Add(Me.btnSave3DSurface)
         Me.tabPageOutput.Controls.Add(Me.btnSave3Dpoint)
-        Me.tabPageOutput.Controls.Add(Me.btnSave2DPolygon)
+        Me.tabPageOutput.Controls.Add(Me.btnSave3DPolygon)
         Me.tabPageOutput.Controls.Add(Me.btnSave2DLine)
         Me.tabPageOutput.Controls.Add(Me.Label37)
         Me.tabPageOutput.Controls.Add(Me.Label36)
@@ -1339,7 +1339,7 @@ Partial Class Form1
     Friend WithEvents Label31 As System.Windows.Forms.Label
     Friend WithEvents Label37 As System.Windows.Forms.Label
     Friend WithEvents cb3DSurface As System.Windows.Forms.CheckBox
-    Friend WithEvents cb2DPolygon As System.Windows.Forms.CheckBox
+    Friend WithEvents cb3DPolygon As System.Windows.Forms.CheckBox
     Friend WithEvents cb2DLine As System.Windows.Forms.CheckBox
     Friend WithEvents cb3DPoint As System.Windows.Forms.CheckBox
     Friend WithEvents txt3DSurfacePath As System.Windows.Forms.TextBox
@@ -1347,7 +1347,7 @@ Partial Class Form1
     Friend WithEvents txt2DLinePath As System.Windows.Forms.TextBox
     Friend WithEvents txt3DPointPath As System.Windows.Forms.TextBox
     Friend WithEvents btnSave3DSurface As System.Windows.Forms.Button
-    Friend WithEvents btnSave2DPolygon As System.Windows.Forms.Button
+    Friend WithEvents btnSave3DPolygon As System.Windows.Forms.Button
     Friend WithEvents btnSave2DLine As System.Windows.Forms.Button
     Friend WithEvents btnSave3Dpoint As System.Windows.Forms.Button
     Friend WithEvents btnStart As System.Windows.Forms.Button

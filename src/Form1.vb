@@ -300,18 +300,14 @@ Public Class Form1
         End If
     End Sub
 
-    ''' <summary>
-    ''' This checkbox drives the row captioned "3D polygon" (txt3DPolygonPath, btnSave2DPolygon,
-    ''' Label36).
-    ''' </summary>
-    Private Sub cb2DPolygon_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb2DPolygon.CheckedChanged
-        If cb2DPolygon.Checked = True Then
+    Private Sub cb3DPolygon_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cb3DPolygon.CheckedChanged
+        If cb3DPolygon.Checked = True Then
             txt3DPolygonPath.Enabled = True
-            btnSave2DPolygon.Enabled = True
+            btnSave3DPolygon.Enabled = True
             Label36.Enabled = True
         Else
             txt3DPolygonPath.Enabled = False
-            btnSave2DPolygon.Enabled = False
+            btnSave3DPolygon.Enabled = False
             Label36.Enabled = False
         End If
     End Sub

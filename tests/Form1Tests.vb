@@ -120,7 +120,7 @@ Public Class Form1Tests
         Dim rows()() As Windows.Forms.Control = {
             New Windows.Forms.Control() {dialog.cb3DPoint, dialog.txt3DPointPath, dialog.btnSave3Dpoint, dialog.Label31},
             New Windows.Forms.Control() {dialog.cb2DLine, dialog.txt2DLinePath, dialog.btnSave2DLine, dialog.Label34},
-            New Windows.Forms.Control() {dialog.cb2DPolygon, dialog.txt3DPolygonPath, dialog.btnSave2DPolygon, dialog.Label36},
+            New Windows.Forms.Control() {dialog.cb3DPolygon, dialog.txt3DPolygonPath, dialog.btnSave3DPolygon, dialog.Label36},
             New Windows.Forms.Control() {dialog.cb3DSurface, dialog.txt3DSurfacePath, dialog.btnSave3DSurface, dialog.Label37}}
         For Each row In rows
             For Each ticked In {True, False}
